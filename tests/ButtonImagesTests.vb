@@ -7,8 +7,9 @@ Public Class ButtonImagesTests
 
     <Fact>
     Public Sub EveryButtonImageLoadsUnderAnyCulture()
-        Assert.Equal(60, Images().Length)
-        Assert.All(Images(), Sub(image) Assert.IsType(Of Bitmap)(image))
+        Dim neutral = Images()
+        Assert.Equal(60, neutral.Length)
+        Assert.All(neutral, Sub(image) Assert.IsType(Of Bitmap)(image))
         My.Resources.Culture = New CultureInfo("fr-FR")
         Try
             Assert.All(Images(), Sub(image) Assert.IsType(Of Bitmap)(image))
